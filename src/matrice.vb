@@ -35,9 +35,9 @@ Public Class matrice
     Dim ima(40) As Bitmap
 
     ''' <summary>
-    ''' Fills the parameter definitions and hides everything that belongs to a result. The def order
-    ''' must stay in step with the Items lists of ListBox1 and ListBox2, since both lists feed their
-    ''' SelectedIndex straight into def and into the matrix.
+    ''' Fills the parameter definitions and the example pictures (ima), and hides everything that
+    ''' belongs to a result. The def order must stay in step with the Items lists of ListBox1 and
+    ''' ListBox2, since both lists feed their SelectedIndex straight into def and into the matrix.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'remplissage def (39)
@@ -91,6 +91,47 @@ Public Class matrice
         Button4.Visible = False
         Button5.Visible = False
         PictureBox1.Visible = False
+
+        ima(1) = My.Resources.ex_1
+        ima(2) = My.Resources.ex_2
+        ima(3) = My.Resources.ex_3
+        ima(4) = My.Resources.ex_4
+        ima(5) = My.Resources.ex_5
+        ima(6) = My.Resources.ex_6
+        ima(7) = My.Resources.ex_7
+        ima(8) = My.Resources.ex_8
+        ima(9) = My.Resources.ex_9
+        ima(10) = My.Resources.ex_10
+        ima(11) = My.Resources.ex_11
+        ima(12) = My.Resources.ex_12
+        ima(13) = My.Resources.ex_13
+        ima(14) = My.Resources.ex_14
+        ima(15) = My.Resources.ex_15
+        ima(16) = My.Resources.ex_16
+        ima(17) = My.Resources.ex_17
+        ima(18) = My.Resources.ex_18
+        ima(19) = My.Resources.ex_19
+        ima(20) = My.Resources.ex_20
+        ima(21) = My.Resources.ex_21
+        ima(22) = My.Resources.ex_22
+        ima(23) = My.Resources.ex_23
+        ima(24) = My.Resources.ex_24
+        ima(25) = My.Resources.ex_25
+        ima(26) = My.Resources.ex_26
+        ima(27) = My.Resources.ex_27
+        ima(28) = My.Resources.ex_28
+        ima(29) = My.Resources.ex_29
+        ima(30) = My.Resources.ex_30
+        ima(31) = My.Resources.ex_31
+        ima(32) = My.Resources.ex_32
+        ima(33) = My.Resources.ex_33
+        ima(34) = My.Resources.ex_34
+        ima(35) = My.Resources.ex_35
+        ima(36) = My.Resources.ex_36
+        ima(37) = My.Resources.ex_37
+        ima(38) = My.Resources.ex_38
+        ima(39) = My.Resources.ex_39
+        ima(40) = My.Resources.ex_40
     End Sub
 
     ''' <summary>
@@ -1874,53 +1915,10 @@ Public Class matrice
     End Sub
 
     ''' <summary>
-    ''' Fills ima with the examples for principles 1 to 40 and shows the one for the first proposed
-    ''' principle, i. ima is filled only in this handler: Button3, Button4 and Button5 read the same
-    ''' array without filling it. Each click reloads all forty resources.
+    ''' Shows the example for the first proposed principle, i, from ima, which Form1_Load fills.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         PictureBox1.Visible = True
-        ima(1) = My.Resources.ex_1
-        ima(2) = My.Resources.ex_2
-        ima(3) = My.Resources.ex_3
-        ima(4) = My.Resources.ex_4
-        ima(5) = My.Resources.ex_5
-        ima(6) = My.Resources.ex_6
-        ima(7) = My.Resources.ex_7
-        ima(8) = My.Resources.ex_8
-        ima(9) = My.Resources.ex_9
-        ima(10) = My.Resources.ex_10
-        ima(11) = My.Resources.ex_11
-        ima(12) = My.Resources.ex_12
-        ima(13) = My.Resources.ex_13
-        ima(14) = My.Resources.ex_14
-        ima(15) = My.Resources.ex_15
-        ima(16) = My.Resources.ex_16
-        ima(17) = My.Resources.ex_17
-        ima(18) = My.Resources.ex_18
-        ima(19) = My.Resources.ex_19
-        ima(20) = My.Resources.ex_20
-        ima(21) = My.Resources.ex_21
-        ima(22) = My.Resources.ex_22
-        ima(23) = My.Resources.ex_23
-        ima(24) = My.Resources.ex_24
-        ima(25) = My.Resources.ex_25
-        ima(26) = My.Resources.ex_26
-        ima(27) = My.Resources.ex_27
-        ima(28) = My.Resources.ex_28
-        ima(29) = My.Resources.ex_29
-        ima(30) = My.Resources.ex_30
-        ima(31) = My.Resources.ex_31
-        ima(32) = My.Resources.ex_32
-        ima(33) = My.Resources.ex_33
-        ima(34) = My.Resources.ex_34
-        ima(35) = My.Resources.ex_35
-        ima(36) = My.Resources.ex_36
-        ima(37) = My.Resources.ex_37
-        ima(38) = My.Resources.ex_38
-        ima(39) = My.Resources.ex_39
-        ima(40) = My.Resources.ex_40
-
         ' i is the value left by the last Validation, which is also the number on this button.
         ' PictureBox1 uses AutoSize, so it takes the size of the image.
         PictureBox1.Image = ima(i)
