@@ -86,14 +86,12 @@ Public Class MatriceTests
 
     <Fact>
     Public Sub AnotherChoiceInEitherListClearsTheResult()
-        Validate(1, 3)
-        Ctl(Of ListBox)("ListBox1").SelectedIndex = 4
-        Assert.Equal("", Ctl(Of TextBox)("TextBox1").Text)
-        Assert.Equal("", ShownButtons())
-        Validate(1, 3)
-        Ctl(Of ListBox)("ListBox2").SelectedIndex = 4
-        Assert.Equal("", Ctl(Of TextBox)("TextBox1").Text)
-        Assert.Equal("", ShownButtons())
+        For Each name In {"ListBox1", "ListBox2"}
+            Validate(1, 3)
+            Ctl(Of ListBox)(name).SelectedIndex = 4
+            Assert.Equal("", Ctl(Of TextBox)("TextBox1").Text)
+            Assert.Equal("", ShownButtons())
+        Next
     End Sub
 
     <Fact>
@@ -107,21 +105,16 @@ Public Class MatriceTests
     End Sub
 
     <Fact>
-    Public Sub PrincipleButtonShowsItsPictureAndAClickHidesIt()
+    Public Sub EachPrincipleButtonShowsItsPictureAndAClickHidesIt()
         Validate(1, 3)
         Dim picture = Ctl(Of PictureBox)("PictureBox1")
-        Ctl(Of Button)("Button2").PerformClick()
-        Assert.True(picture.Visible)
-        Assert.NotNull(picture.Image)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(picture, {EventArgs.Empty})
-        Assert.False(picture.Visible)
-    End Sub
-
-    <Fact>
-    Public Sub LaterButtonShowsItsPictureWhenClickedFirst()
-        Validate(1, 3)
-        Ctl(Of Button)("Button3").PerformClick()
-        Assert.True(Ctl(Of PictureBox)("PictureBox1").Visible)
-        Assert.NotNull(Ctl(Of PictureBox)("PictureBox1").Image)
+        ' Button3 comes first: a later button must show its picture before Button2 is ever clicked.
+        For Each name In {"Button3", "Button2"}
+            Ctl(Of Button)(name).PerformClick()
+            Assert.True(picture.Visible)
+            Assert.NotNull(picture.Image)
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(picture, {EventArgs.Empty})
+            Assert.False(picture.Visible)
+        Next
     End Sub
 End Class
