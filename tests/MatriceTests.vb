@@ -108,8 +108,8 @@ Public Class MatriceTests
     Public Sub EachPrincipleButtonShowsItsPictureAndAClickHidesIt()
         Validate(1, 3)
         Dim picture = Ctl(Of PictureBox)("PictureBox1")
-        ' Button3 comes first: a later button must show its picture before Button2 is ever clicked.
-        For Each name In {"Button3", "Button2"}
+        ' Button2 comes last: each later button must show its picture before Button2 is ever clicked.
+        For Each name In {"Button3", "Button4", "Button5", "Button2"}
             Ctl(Of Button)(name).PerformClick()
             Assert.True(picture.Visible)
             Assert.NotNull(picture.Image)
