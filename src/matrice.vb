@@ -237,10 +237,8 @@ Public Class matrice
 
 
         'remplissage table
-        Dim ta(38, 38) As String
-        ' Tabli and ta refer to the same 39 by 39 array, with indexes 0 to 38, one per parameter.
-        Dim Tabli(,) As String
-        Tabli = ta
+        ' Tabli is a 39 by 39 array, with indexes 0 to 38, one per parameter.
+        Dim Tabli(38, 38) As String
         ' The row index is the parameter to improve minus 1 (ListBox1), and the column index is
         ' the parameter that worsens minus 1 (ListBox2). Each cell is a string of one to four
         ' two-digit principle numbers, in the order they are shown. "00" means there is no
