@@ -39,7 +39,7 @@ Public Class matrice
     ''' belongs to a result. The def order must stay in step with the Items lists of ListBox1 and
     ''' ListBox2, since both lists feed their SelectedIndex straight into def and into the matrix.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub matrice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'remplissage def (39)
         def(0) = "1 : Poids d'un objet mobile" & vbCrLf & "On parle de poids en introduisant la gravité (à ne pas confondre avec la masse de l'objet)."
         def(1) = "2 : Poids d'un objet immobile" & vbCrLf & "On parle de poids en introduisant la gravité (à ne pas confondre avec la masse de l'objet)."
@@ -1913,7 +1913,7 @@ Public Class matrice
     End Sub
 
     ''' <summary>
-    ''' Shows the example for the first proposed principle, i, from ima, which Form1_Load fills.
+    ''' Shows the example for the first proposed principle, i, from ima, which matrice_Load fills.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         PictureBox1.Visible = True
