@@ -26,7 +26,7 @@ Public Class matrice
     ''' propos is the raw matrix cell for the current pair, and c1 to c4 are its four two-character
     ''' slices.
     ''' </summary>
-    Dim licol, propos As String
+    Dim propos As String
     Dim c1, c2, c3, c4 As String
     ''' <summary>
     ''' ima(n) is the example picture for principle n, numbered like contra. Slot 0 is never filled,
